@@ -66,7 +66,7 @@ Partial Class Form1
         Me.verLabel.ForeColor = System.Drawing.Color.Black
         Me.verLabel.Location = New System.Drawing.Point(373, 489)
         Me.verLabel.Name = "verLabel"
-        Me.verLabel.Size = New System.Drawing.Size(225, 23)
+        Me.verLabel.Size = New System.Drawing.Size(225, 30)
         Me.verLabel.TabIndex = 12
         Me.verLabel.Text = "Version 23"
         Me.verLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
