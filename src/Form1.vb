@@ -24,7 +24,7 @@ Public Class Form1
     ''' <summary>
     ''' Holds the last launch target, because the error handlers show it in their messages.
     ''' </summary>
-    Dim rub As String
+    Dim launchTarget As String
     Public Sub loadfiletext(ByVal openname As String, ByRef textstr As String, ByVal rw As Integer)
         Dim errcount As Integer = 0
         On Error GoTo hand
@@ -387,14 +387,14 @@ hand:
     Public Sub loadhelp(ByVal helpfile As String)
         ' The help file is started through its file association, so an .htm file opens in the
         ' default browser maximized.
-        rub = CurDir() + "\bw\help\" + helpfile
+        launchTarget = CurDir() + "\bw\help\" + helpfile
         On Error GoTo hand
         Dim myProcess As New System.Diagnostics.Process()
 
         ' If the executable is not an internal command, 
         ' add the full path for the program. This is only needed when
         ' when not launching a .bat, .cmd, or .exe file.
-        myProcess.StartInfo.FileName = rub
+        myProcess.StartInfo.FileName = launchTarget
 
         ' Launch the help file with maximized window style.
         myProcess.StartInfo.WindowStyle = ProcessWindowStyle.Maximized
@@ -405,17 +405,17 @@ hand:
 hand:
         ' Stops a failure inside the handler from raising a second error.
         On Error Resume Next
-        MsgBox("HELP FILES COULD NOT LOAD " + rub)
+        MsgBox("HELP FILES COULD NOT LOAD " + launchTarget)
     End Sub
     Public Sub loadprogram(ByVal program As String)
-        rub = CurDir() + "\" + program
+        launchTarget = CurDir() + "\" + program
         On Error GoTo hand
         Dim myProcess As New System.Diagnostics.Process()
 
         ' If the executable is not an internal command, 
         ' add the full path for the program. This is only needed when
         ' when not launching a .bat, .cmd, or .exe file.
-        myProcess.StartInfo.FileName = rub
+        myProcess.StartInfo.FileName = launchTarget
 
         ' Launch the program with normal window style.
         myProcess.StartInfo.WindowStyle = ProcessWindowStyle.Normal
@@ -424,7 +424,7 @@ hand:
         Exit Sub
 hand:
         On Error Resume Next
-        MsgBox("PROGRAM FILE COULD NOT LOAD " + rub)
+        MsgBox("PROGRAM FILE COULD NOT LOAD " + launchTarget)
     End Sub
 
 
@@ -433,14 +433,14 @@ hand:
     ''' </summary>
     Public Sub loadprogramNoDir(ByVal program As String, Optional ByVal off As Integer = 0)
 
-        rub = program
+        launchTarget = program
         On Error GoTo hand
         Dim myProcess As New System.Diagnostics.Process()
 
         ' If the executable is not an internal command, 
         ' add the full path for the program. This is only needed when
         ' when not launching a .bat, .cmd, or .exe file.
-        myProcess.StartInfo.FileName = rub
+        myProcess.StartInfo.FileName = launchTarget
 
         ' Launch the program with normal window style.
         myProcess.StartInfo.WindowStyle = ProcessWindowStyle.Normal
@@ -458,7 +458,7 @@ hand:
             End If
 
         Else
-            MsgBox("PROGRAM FILE COULD NOT LOAD " + rub)
+            MsgBox("PROGRAM FILE COULD NOT LOAD " + launchTarget)
             Exit Sub
         End If
         Exit Sub
